@@ -60,15 +60,16 @@ Public Class FrmMathThingTests
     <Fact>
     Public Sub ClearEmptiesTheBoxesAndDisablesTheSteps()
         Using form = ShownForm()
+            Dim steps = {form.btnDouble3Digit, form.btnDivide7, form.btnDivide11, form.btnDivide13}
             form.txtUserEnter.Text = "123"
-            For Each button In {form.btnDouble3Digit, form.btnDivide7, form.btnDivide11, form.btnDivide13}
+            For Each button In steps
                 button.PerformClick()
             Next
             form.btnClear.PerformClick()
             For Each box In {form.txtUserEnter, form.txtDouble3Digit, form.txtDivide7, form.txtDivide11, form.txtDivide13}
                 Assert.Equal("", box.Text)
             Next
-            For Each button In {form.btnDouble3Digit, form.btnDivide7, form.btnDivide11, form.btnDivide13}
+            For Each button In steps
                 Assert.False(button.Enabled)
             Next
         End Using
